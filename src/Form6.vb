@@ -223,7 +223,7 @@ Public Class ออกรายงาน
         ' with a fixed pattern and culture rather than the machine's short date format. The time
         ' of day is dropped, and BETWEEN includes both ends. The fifth of November becomes
         ' 11/05/yyyy. No space is needed before AND because # closes the literal.
-        gSQL = "select * from qtysell where Date BETWEEN #" & dtp1.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-EN")) & "#AND #" & dtp2.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-EN")) & "#"
+        gSQL = "select * from qtysell where Date BETWEEN #" & dtp1.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-US")) & "#AND #" & dtp2.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-US")) & "#"
 
         With cmd
             .CommandType = CommandType.Text
@@ -270,7 +270,7 @@ Public Class ออกรายงาน
         Dim dt As New DataTable
         Dim cmd As New OleDb.OleDbCommand
 
-        gSQL = "select * from qtyOrders where Date BETWEEN #" & dtp1.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-EN")) & "#AND #" & dtp2.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-EN")) & "#"
+        gSQL = "select * from qtyOrders where Date BETWEEN #" & dtp1.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-US")) & "#AND #" & dtp2.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-US")) & "#"
 
         With cmd
             .CommandType = CommandType.Text
@@ -329,7 +329,7 @@ Public Class ออกรายงาน
         Dim dt As New DataTable
         Dim cmd As New OleDb.OleDbCommand
 
-        gSQL = "select * from Shipping_H where Date_Shipping BETWEEN #" & dtp1.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-EN")) & "#AND #" & dtp2.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-EN")) & "#"
+        gSQL = "select * from Shipping_H where Date_Shipping BETWEEN #" & dtp1.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-US")) & "#AND #" & dtp2.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-US")) & "#"
 
         With cmd
             .CommandType = CommandType.Text
@@ -390,7 +390,7 @@ Public Class ออกรายงาน
 
         ' Keep this column order, because setGridProduce and Produce_status address the columns by
         ' index, with status at 7.
-        gSQL = "select Orders_No,Produce_ID,productName,QTY,Price,Sum,Name_Customer,status,Date from qtyProduce where Date BETWEEN #" & dtp1.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-EN")) & "#AND #" & dtp2.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-EN")) & "#"
+        gSQL = "select Orders_No,Produce_ID,productName,QTY,Price,Sum,Name_Customer,status,Date from qtyProduce where Date BETWEEN #" & dtp1.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-US")) & "#AND #" & dtp2.Value.ToString("M/dd/yyyy", New Globalization.CultureInfo("en-US")) & "#"
 
         With cmd
             .CommandType = CommandType.Text

@@ -67,7 +67,7 @@ Partial Class ค้นหาการขาย
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.BackgroundImage = My.Resources.Resources.ปกBELRERELประวัติ21
+        Me.BackgroundImage = My.Resources.Resources.ปกMANU_CALMELIAประวัติ21
         Me.ClientSize = New System.Drawing.Size(1278, 760)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.TextBox2)
