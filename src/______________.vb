@@ -50,7 +50,7 @@ Public Class ประวัติการผลิต
                 Row = .CurrentRow.Index
                 รับคำสังผลิตจากลูกค้า.txtOrderNo.Text = .Rows(Row).Cells("Orders_No").Value.ToString
                 รับคำสังผลิตจากลูกค้า.TextBox1.Text = .Rows(Row).Cells("Name_Customer").Value.ToString
-                รับคำสังผลิตจากลูกค้า.cbostatus.Text = .Rows(Row).Cells("status").OwningColumn.HeaderText
+                รับคำสังผลิตจากลูกค้า.cbostatus.Text = .Rows(Row).Cells("status").Value.ToString
 
 
                 ' Each click appends one line to the order form's list, then sorts the list by
