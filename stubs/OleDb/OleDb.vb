@@ -94,12 +94,11 @@ Namespace Global.System.Data.OleDb
             Dim insert = InsertValues.Match(CommandText)
             If insert.Success Then
                 Using columns = Connection.Sqlite.CreateCommand()
-                    columns.CommandText = "PRAGMA table_info(" & insert.Groups(1).Value & ")"
+                    columns.CommandText = "SELECT cid FROM pragma_table_info(?) WHERE upper(type) LIKE '%DATE%'"
+                    columns.Parameters.Add(New SqliteParameter With {.Value = insert.Groups(1).Value})
                     Using reader = columns.ExecuteReader()
                         While reader.Read()
-                            If reader("type").ToString().ToUpperInvariant().Contains("DATE") Then
-                                positions.Add(Convert.ToInt32(reader("cid")))
-                            End If
+                            positions.Add(Convert.ToInt32(reader(0)))
                         End While
                     End Using
                 End Using
