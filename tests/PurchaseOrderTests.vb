@@ -78,8 +78,8 @@ Public Class PurchaseOrderTests
         Assert.That(MessageShownBy(Sub() screen.btnSave.PerformClick()), Iz.EqualTo("บันทึกการสั่งสินค้าแล้ว"))
         Assert.That(Rows("SELECT Orders_No, date(date), Store_ID, TotalSUM FROM ODT WHERE Orders_No = 'OD003'"),
                     Iz.EqualTo({$"OD003|{Today:yyyy-MM-dd}|S01|1,020.00"}))
-        Assert.That(Rows("SELECT * FROM ODV WHERE Orders_No = 'OD003' ORDER BY Line"),
-                    Iz.EqualTo({"OD003|1|P003|90|10|900", "OD003|2|P001|120|1|120"}))
+        Assert.That(Rows("SELECT *, typeof(Price) || typeof(QTY) || typeof(SUM) FROM ODV WHERE Orders_No = 'OD003' ORDER BY Line"),
+                    Iz.EqualTo({"OD003|1|P003|90|10|900|realintegerreal", "OD003|2|P001|120|1|120|realintegerreal"}))
         Assert.That(screen.ListView1.Items.Count, Iz.EqualTo(0))
         Assert.That(screen.txtOrderNo.Text, Iz.EqualTo("OD004"))
     End Sub
