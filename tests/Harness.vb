@@ -88,6 +88,11 @@ Public MustInherit Class ShopTest
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(index).Value.ToString()).ToList()
     End Function
 
+    ''' <summary>The product codes whose stock cell (column 4) is marked red.</summary>
+    Protected Shared Function LowStock(grid As DataGridView) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Cells(4).Style.BackColor = Color.Red).Select(Function(r) r.Cells(0).Value.ToString()).ToList()
+    End Function
+
     ''' <summary>The lines of a list view, each as its texts joined by "|".</summary>
     Protected Shared Function Lines(list As ListView) As List(Of String)
         Return list.Items.Cast(Of ListViewItem)().Select(Function(item) String.Join("|", item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()

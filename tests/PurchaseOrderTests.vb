@@ -22,8 +22,7 @@ Public Class PurchaseOrderTests
         Assert.That(screen.cboStore.Text, Iz.EqualTo("ร้านสยามผ้าไทย"))
         Assert.That(screen.cboStore.Items.Count, Iz.EqualTo(3))
         Assert.That(Column(screen.dgvProduct_Order, 4), Iz.EqualTo({"120", "350", "90", "150"}))
-        Dim red = screen.dgvProduct.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Cells(4).Style.BackColor = Color.Red)
-        Assert.That(red.Select(Function(r) r.Cells(0).Value), Iz.EqualTo({"P002"}))
+        Assert.That(LowStock(screen.dgvProduct), Iz.EqualTo({"P002"}))
         Assert.That(screen.txtOrderNo.Text, Iz.EqualTo("OD003"))
     End Sub
 

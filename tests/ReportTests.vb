@@ -46,8 +46,7 @@ Public Class ReportTests
     <Test>
     Public Sub TheProductReportMarksLowStockRed()
         reports.cbolist.SelectedItem = "ข้อมูลสินค้า"
-        Dim red = reports.dgv.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Cells(4).Style.BackColor = Color.Red)
-        Assert.That(red.Select(Function(r) r.Cells(0).Value), Iz.EqualTo({"P002"}))
+        Assert.That(LowStock(reports.dgv), Iz.EqualTo({"P002"}))
     End Sub
 
     <Test>
