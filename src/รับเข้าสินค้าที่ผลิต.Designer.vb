@@ -50,6 +50,7 @@ Partial Class รับเข้าสินค้าที่ผลิต
         '
         'Label1
         '
+        Me.Label1.AutoSize = True
         Me.Label1.BackColor = System.Drawing.Color.White
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label1.Location = New System.Drawing.Point(20, 20)
@@ -68,6 +69,7 @@ Partial Class รับเข้าสินค้าที่ผลิต
         '
         'Label2
         '
+        Me.Label2.AutoSize = True
         Me.Label2.BackColor = System.Drawing.Color.White
         Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label2.Location = New System.Drawing.Point(20, 60)
@@ -86,6 +88,7 @@ Partial Class รับเข้าสินค้าที่ผลิต
         '
         'lblproductName
         '
+        Me.lblproductName.AutoSize = True
         Me.lblproductName.BackColor = System.Drawing.Color.White
         Me.lblproductName.Font = New System.Drawing.Font("Microsoft Sans Serif", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.lblproductName.Location = New System.Drawing.Point(420, 60)
@@ -95,6 +98,7 @@ Partial Class รับเข้าสินค้าที่ผลิต
         '
         'Label3
         '
+        Me.Label3.AutoSize = True
         Me.Label3.BackColor = System.Drawing.Color.White
         Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label3.Location = New System.Drawing.Point(20, 100)
@@ -114,6 +118,7 @@ Partial Class รับเข้าสินค้าที่ผลิต
         '
         'Label4
         '
+        Me.Label4.AutoSize = True
         Me.Label4.BackColor = System.Drawing.Color.White
         Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label4.Location = New System.Drawing.Point(340, 100)
@@ -133,6 +138,7 @@ Partial Class รับเข้าสินค้าที่ผลิต
         '
         'Label5
         '
+        Me.Label5.AutoSize = True
         Me.Label5.BackColor = System.Drawing.Color.White
         Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label5.Location = New System.Drawing.Point(20, 140)
@@ -152,6 +158,7 @@ Partial Class รับเข้าสินค้าที่ผลิต
         '
         'Label7
         '
+        Me.Label7.AutoSize = True
         Me.Label7.BackColor = System.Drawing.Color.White
         Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label7.Location = New System.Drawing.Point(20, 180)
@@ -170,6 +177,7 @@ Partial Class รับเข้าสินค้าที่ผลิต
         '
         'Label8
         '
+        Me.Label8.AutoSize = True
         Me.Label8.BackColor = System.Drawing.Color.White
         Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label8.Location = New System.Drawing.Point(20, 220)
@@ -189,6 +197,7 @@ Partial Class รับเข้าสินค้าที่ผลิต
         '
         'Label9
         '
+        Me.Label9.AutoSize = True
         Me.Label9.BackColor = System.Drawing.Color.White
         Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label9.Location = New System.Drawing.Point(20, 260)
@@ -216,6 +225,7 @@ Partial Class รับเข้าสินค้าที่ผลิต
         '
         'Label10
         '
+        Me.Label10.AutoSize = True
         Me.Label10.BackColor = System.Drawing.Color.White
         Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label10.Location = New System.Drawing.Point(20, 300)
