@@ -29,13 +29,6 @@ Public Class ReportTests
     End Sub
 
     <Test>
-    Public Sub ANewStartDateReloadsTheReport()
-        reports.cbolist.SelectedItem = "ข้อมูลการสั่งผลิต"
-        reports.dtp1.Value = New Date(2026, 11, 20)
-        Assert.That(Column(reports.dgv, 0), Iz.EqualTo({"PD002", "PD003"}))
-    End Sub
-
-    <Test>
     Public Sub AReversedRangeIsRefused()
         reports.dtp2.Value = New Date(2026, 11, 30)
         Assert.That(MessageShownBy(Sub() reports.dtp1.Value = New Date(2026, 12, 10)), Iz.EqualTo("คุณไม่สามารถเลือกวันที่ของอนาคตได้"))
@@ -50,10 +43,11 @@ Public Class ReportTests
     End Sub
 
     <Test>
-    Public Sub TheProductionReportColoursEachStatusAlsoAfterADateChange()
+    Public Sub TheProductionReportReloadsAndColoursEachStatusAfterADateChange()
         reports.cbolist.SelectedItem = "ข้อมูลการสั่งผลิต"
         Assert.That(StatusColours(), Iz.EqualTo({"กำลังผลิต=Yellow", "กำลังผลิต=Yellow", "ผลิตเสร็จแล้ว=Green", "ยังไม่ผลิต=Red"}))
         reports.dtp1.Value = New Date(2026, 11, 20)
+        Assert.That(Column(reports.dgv, 0), Iz.EqualTo({"PD002", "PD003"}))
         Assert.That(StatusColours(), Iz.EqualTo({"ผลิตเสร็จแล้ว=Green", "ยังไม่ผลิต=Red"}))
     End Sub
 
