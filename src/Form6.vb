@@ -56,12 +56,12 @@ Public Class ออกรายงาน
 
             dr = .ExecuteReader
 
-            ' When the query returns no rows, DataSource is not touched and the grid keeps showing
-            ' the previous report.
+            ' When the query returns no rows, the grid gets the empty table, so no earlier report
+            ' stays shown.
             If dr.HasRows Then
                 dt.Load(dr)
-                dgv.DataSource = dt
             End If
+            dgv.DataSource = dt
 
             ' Closing the shared reader frees cnn for the next command, because an OLE DB
             ' connection allows only one open reader.
@@ -101,8 +101,8 @@ Public Class ออกรายงาน
 
             If dr.HasRows Then
                 dt.Load(dr)
-                dgv.DataSource = dt
             End If
+            dgv.DataSource = dt
             dr.Close()
         End With
         cmd = Nothing
@@ -136,9 +136,8 @@ Public Class ออกรายงาน
 
             If dr.HasRows Then
                 dt.Load(dr)
-                dgv.DataSource = dt
-
             End If
+            dgv.DataSource = dt
             dr.Close()
         End With
         cmd = Nothing
@@ -170,8 +169,8 @@ Public Class ออกรายงาน
 
             If dr.HasRows Then
                 dt.Load(dr)
-                dgv.DataSource = dt
             End If
+            dgv.DataSource = dt
 
             dr.Close()
         End With
@@ -234,8 +233,8 @@ Public Class ออกรายงาน
 
             If dr.HasRows Then
                 dt.Load(dr)
-                dgv.DataSource = dt
             End If
+            dgv.DataSource = dt
 
             dr.Close()
         End With
@@ -281,8 +280,8 @@ Public Class ออกรายงาน
 
             If dr.HasRows Then
                 dt.Load(dr)
-                dgv.DataSource = dt
             End If
+            dgv.DataSource = dt
 
             dr.Close()
         End With
@@ -340,8 +339,8 @@ Public Class ออกรายงาน
 
             If dr.HasRows Then
                 dt.Load(dr)
-                dgv.DataSource = dt
             End If
+            dgv.DataSource = dt
 
             dr.Close()
         End With
@@ -401,8 +400,8 @@ Public Class ออกรายงาน
 
             If dr.HasRows Then
                 dt.Load(dr)
-                dgv.DataSource = dt
             End If
+            dgv.DataSource = dt
 
             dr.Close()
         End With
@@ -526,10 +525,10 @@ Public Class ออกรายงาน
     Private Sub txtrad()
         For Each row As DataGridViewRow In dgv.Rows
             ' Columns 4 and 5 are QTY and Order_point in the fixed column list of ShowListProduct.
-            ' Convert.ToInt32 turns Nothing into 0, but a DBNull cell makes it throw. For example,
-            ' QTY 3 with Order_point 5 is marked red, while 5 and 5 gets the default colour.
-            Dim qtyValue As Integer = Convert.ToInt32(row.Cells(4).Value)
-            Dim orderPointValue As Integer = Convert.ToInt32(row.Cells(5).Value)
+            ' Nothing and an empty (DBNull) cell both count as 0. For example, QTY 3 with
+            ' Order_point 5 is marked red, while 5 and 5 gets the default colour.
+            Dim qtyValue As Integer = If(IsDBNull(row.Cells(4).Value), 0, Convert.ToInt32(row.Cells(4).Value))
+            Dim orderPointValue As Integer = If(IsDBNull(row.Cells(5).Value), 0, Convert.ToInt32(row.Cells(5).Value))
 
             If qtyValue < orderPointValue Then
                 row.Cells(4).Style.BackColor = Color.Red
@@ -605,10 +604,12 @@ Public Class ออกรายงาน
     End Sub
 
     Private Sub dtp2_ValueChanged(sender As Object, e As EventArgs) Handles dtp2.ValueChanged
-        ' Unlike dtp1, this only warns. The reversed range is kept, and the grid is not reloaded
-        ' until the report or the start date changes.
+        ' Unlike dtp1, this only warns and keeps a reversed range, without reloading. A valid range
+        ' reloads the report through dtp1's handler.
         If dtp2.Value < dtp1.Value Then
             MessageBox.Show("คุณไม่สามารถเลือกวันที่ของอนาคตได้", "ข้อมูลเวลาผิดพลาด", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            dtp1_ValueChanged(sender, e)
         End If
     End Sub
 

@@ -37,9 +37,10 @@ Public Class ReportTests
     End Sub
 
     <Test>
-    Public Sub TheProductReportMarksLowStockRed()
+    Public Sub TheProductReportMarksLowStockRedAndAnEmptyStockToo()
+        Rows("UPDATE Product_H SET QTY = NULL WHERE ProductNo = 'P003'")
         reports.cbolist.SelectedItem = "ข้อมูลสินค้า"
-        Assert.That(LowStock(reports.dgv), Iz.EqualTo({"P002"}))
+        Assert.That(LowStock(reports.dgv), Iz.EqualTo({"P002", "P003"}))
     End Sub
 
     <Test>
@@ -49,6 +50,19 @@ Public Class ReportTests
         reports.dtp1.Value = New Date(2026, 11, 20)
         Assert.That(Column(reports.dgv, 0), Iz.EqualTo({"PD002", "PD003"}))
         Assert.That(StatusColours(), Iz.EqualTo({"ผลิตเสร็จแล้ว=Green", "ยังไม่ผลิต=Red"}))
+        reports.dtp2.Value = New Date(2026, 11, 30)
+        Assert.That(StatusColours(), Iz.EqualTo({"ผลิตเสร็จแล้ว=Green"}))
+    End Sub
+
+    <Test>
+    Public Sub AReportWithNoRowsEmptiesTheGrid()
+        Rows("DELETE FROM Customer; DELETE FROM Employee_ALL; DELETE FROM Admission_order")
+        SetRange(reports, New Date(2000, 1, 1), New Date(2000, 1, 2))
+        For Each report In {"ข้อมูลการขาย", "ข้อมูลสั่งชื้อเข้าร้าน", "ข้อมูลการจัดส่ง", "ข้อมูลการสั่งผลิต", "ข้อมูลลูกค้า", "ข้อมูลพนักงาน", "ข้อมูลรับเข้าสินค้า"}
+            reports.cbolist.SelectedItem = "ข้อมูลสินค้า"
+            reports.cbolist.SelectedItem = report
+            Assert.That(reports.dgv.RowCount, Iz.EqualTo(0), report)
+        Next
     End Sub
 
     <Test>
