@@ -73,20 +73,21 @@ Public Class ค้นหาการขาย
 
             dr = .ExecuteReader
 
-            ' A search with no matches leaves the earlier results shown.
+            ' A search with no matches empties the grid.
             If dr.HasRows Then
                 dt.Load(dr)
-                DataGridView1.DataSource = dt
             End If
+            DataGridView1.DataSource = dt
             dr.Close()
         End With
+        SetGridProducts()
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
         With DataGridView1
-            ' Header clicks give -1. Cells 0 to 4 map in column order, and the date goes through
-            ' its string form, so CDate parses it using the current culture.
+            ' Header clicks give -1 and leave the form open. Cells 0 to 4 map in column order, and
+            ' the date goes through its string form, so CDate parses it using the current culture.
             If e.RowIndex >= 0 Then
                 Dim row As Integer
                 row = .CurrentRow.Index
@@ -97,9 +98,9 @@ Public Class ค้นหาการขาย
                 จัดการข้อมูลการขาย.TextBox2.Text = .Rows(row).Cells(3).Value.ToString
                 จัดการข้อมูลการขาย.lblTotal.Text = .Rows(row).Cells(4).Value.ToString
 
+                Me.Close()
             End If
         End With
-        Me.Close()
 
     End Sub
 

@@ -65,9 +65,9 @@ Public Class ประวัติการผลิต
                 รับคำสังผลิตจากลูกค้า.ListView1.Items.Add(lsproducts)
                 รับคำสังผลิตจากลูกค้า.ListView1.Sorting = SortOrder.Ascending
                 รับคำสังผลิตจากลูกค้า.ListView1.Sort()
+                Me.Close()
             End If
         End With
-        Me.Close()
     End Sub
 
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
@@ -86,13 +86,14 @@ Public Class ประวัติการผลิต
             .Parameters.AddWithValue("@ProductName", "%" & TextBox2.Text & "%")
             dr = .ExecuteReader
         End With
-        ' When nothing matches, the grid keeps showing its previous rows.
+        ' When nothing matches, the grid is emptied.
         If dr.HasRows Then
             dt.Load(dr)
-            qtypdt.DataSource = dt
         End If
+        qtypdt.DataSource = dt
         dr.Close()
         cmd = Nothing
+        SetGridProducts()
     End Sub
 
     Private Sub ประวัติการผลิต_Load(sender As Object, e As EventArgs) Handles MyBase.Load

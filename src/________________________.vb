@@ -62,10 +62,11 @@ Public Class ประวัติการรับเข้าที่ผล�
         End With
         If dr.HasRows Then
             dt.Load(dr)
-            qtypdt.DataSource = dt
         End If
+        qtypdt.DataSource = dt
         dr.Close()
         cmd = Nothing
+        SetGridProducts()
     End Sub
 
     Private Sub qtypdt_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles qtypdt.CellContentClick
@@ -88,10 +89,10 @@ Public Class ประวัติการรับเข้าที่ผล�
                 รับเข้าสินค้าที่ผลิต.note.Text = .Rows(irow).Cells(8).Value.ToString
                 รับเข้าสินค้าที่ผลิต.numQTY.Value = CDec("0")
                 รับเข้าสินค้าที่ผลิต.Label18.Text = ""
+                ' Closes after one pick. The receiving form keeps the copied values.
+                Me.Close()
             End If
         End With
-        ' Closes after one pick. The receiving form keeps the copied values.
-        Me.Close()
     End Sub
 End Class
 End Namespace

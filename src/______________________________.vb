@@ -54,14 +54,14 @@ Public Class ค้นหาการสั่งซื้อสินค้า�
             .Parameters.AddWithValue("@OrdersNo", "%" & TextBox2.Text & "%")
             .Connection = cnn
             dr = .ExecuteReader
-            ' When nothing matches, the grid keeps showing the previous results rather than going
-            ' empty.
+            ' When nothing matches, the grid goes empty.
             If dr.HasRows Then
                 dt.Load(dr)
-                DataGridView1.DataSource = dt
             End If
+            DataGridView1.DataSource = dt
             dr.Close()
         End With
+        SetGridProducts()
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
@@ -74,10 +74,10 @@ Public Class ค้นหาการสั่งซื้อสินค้า�
                 จัดการข้อมูลการสั่งซื้อสินค้าเข้าร้าน.cboStore.SelectedValue = .Rows(i).Cells(2).Value.ToString
                 จัดการข้อมูลการสั่งซื้อสินค้าเข้าร้าน.lblTotal.Text = .Rows(i).Cells(3).Value.ToString
 
+                ' Clicking a header (row -1) copies nothing and leaves the form open.
+                Me.Close()
             End If
         End With
-        ' Clicking a header (row -1) still closes the form, without copying anything.
-        Me.Close()
     End Sub
 
 End Class

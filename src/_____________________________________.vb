@@ -35,13 +35,13 @@ Public Class จัดการข้อมูลการสั่งซื้�
     End Sub
     ''' <summary>
     ''' Reads cells 4 and 5 as QTY and Order_point, so it depends on the SELECT column order in
-    ''' ShowListProduct. A stock equal to its order point is not marked red.
+    ''' ShowListProduct. An empty cell counts as 0. A stock equal to its order point is not marked red.
     ''' </summary>
     Private Sub txtrad()
         For Each row As DataGridViewRow In dgvProduct.Rows
             'เปลี่ยนสีถ้าสต๊อกน้อยกว่าจุดสั่งซื้อ
-            Dim quantity As Integer = Convert.ToInt32(row.Cells(4).Value)
-            Dim limit As Integer = Convert.ToInt32(row.Cells(5).Value)
+            Dim quantity As Integer = If(IsDBNull(row.Cells(4).Value), 0, Convert.ToInt32(row.Cells(4).Value))
+            Dim limit As Integer = If(IsDBNull(row.Cells(5).Value), 0, Convert.ToInt32(row.Cells(5).Value))
 
             If (quantity < limit) Then
                 row.Cells(4).Style.BackColor = Color.Red
@@ -186,9 +186,9 @@ Public Class จัดการข้อมูลการสั่งซื้�
         End If
     End Sub
     ''' <summary>
-    ''' Takes the top Orders_No in text sort order and adds one to its three digits after "OD". For
-    ''' example "OD041" gives "041", then 42, then "OD042". An empty ODT gives "OD001". Zero padding
-    ''' keeps text order the same as number order.
+    ''' Takes the highest number after "OD" among all Orders_No and adds one. For example "OD041"
+    ''' gives 41, then 42, then "OD042", and "OD1000" above "OD999" gives "OD1001". An empty ODT gives
+    ''' "OD001". Text order alone puts "OD999" above "OD1000", so every row is read.
     ''' </summary>
     Private Sub AutoRunNo()
         Try
@@ -209,10 +209,12 @@ Public Class จัดการข้อมูลการสั่งซื้�
 
             If ds.Tables(0).Rows.Count > 0 Then
                 Dim str As String
-                ' Needs an Orders_No of at least five characters. A shorter one throws, and the
+                ' Needs Orders_No values of at least two characters. A shorter one throws, and the
                 ' Catch reports it.
-                str = ds.Tables(0).Rows(0).Item("Orders_No").ToString.Substring(2, 3)
-                num = Val(str) + 1
+                For Each orderRow As DataRow In ds.Tables(0).Rows
+                    str = orderRow.Item("Orders_No").ToString.Substring(2)
+                    If Val(str) + 1 > num Then num = Val(str) + 1
+                Next
                 max = "OD" & num.ToString("000")
             Else
                 max = "OD001"
@@ -257,7 +259,7 @@ Public Class จัดการข้อมูลการสั่งซื้�
     ''' resets it.
     ''' </summary>
     Private Sub Mycalc()
-        Dim sum As Single = 0
+        Dim sum As Double = 0
         Dim i As Integer
         If ListView1.Items.Count > 0 Then
             For i = 0 To ListView1.Items.Count - 1
@@ -433,7 +435,7 @@ Public Class จัดการข้อมูลการสั่งซื้�
             Dim orderNo As String = txtOrderNo.Text
             Dim sum As String = lblTotal.Text
 
-            reportDoc.Load("C:\Users\User\source\repos\ออกแบบหน้าจอV2\ออกแบบหน้าจอV2\Orders.rpt")
+            reportDoc.Load(IO.Path.Combine(Application.StartupPath, "Orders.rpt"))
             reportDoc.SetParameterValue("rptOrders", orderNo)
             reportDoc.SetParameterValue("sum", sum)
             ใบเสร็จสั่งซื้อ.CrystalReportViewer1.ReportSource = reportDoc
@@ -497,7 +499,7 @@ Public Class จัดการข้อมูลการสั่งซื้�
 
     ''' <summary>
     ''' Runs on every change to TextBox2. It uses its own command, so no Parameters.Clear is needed.
-    ''' When nothing matches, the grid keeps its previous rows.
+    ''' When nothing matches, the grid is emptied.
     ''' </summary>
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
         Dim dt As New DataTable
@@ -516,11 +518,12 @@ Public Class จัดการข้อมูลการสั่งซื้�
 
             If dr.HasRows Then
                 dt.Load(dr)
-                dgvProduct_Order.DataSource = dt
             End If
+            dgvProduct_Order.DataSource = dt
 
             dr.Close()
         End With
+        SetGridProduct_Order()
 
     End Sub
 End Class

@@ -79,6 +79,13 @@ Public MustInherit Class ShopTest
         Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(0, row))
     End Sub
 
+    ''' <summary>Clicks a column's header text: the form's handler gets row -1, as on Windows.</summary>
+    Protected Shared Sub ClickHeader(grid As DataGridView)
+        Dim key = GetType(DataGridView).GetField("CellContentClickEvent", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Dim handlers As ComponentModel.EventHandlerList = GetType(ComponentModel.Component).GetProperty("Events", Hidden).GetValue(grid)
+        CType(handlers(key), DataGridViewCellEventHandler).Invoke(grid, New DataGridViewCellEventArgs(0, -1))
+    End Sub
+
     Protected Shared Sub PressEnter(box As TextBox)
         Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
     End Sub

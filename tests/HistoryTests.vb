@@ -12,8 +12,12 @@ Public Class HistoryTests
         Assert.That(Column(search.DataGridView1, 0), Iz.EqualTo({"SE001", "SE002", "SE003", "SE004"}))
         search.TextBox2.Text = "สมชาย"
         Assert.That(Column(search.DataGridView1, 0), Iz.EqualTo({"SE001", "SE003"}))
+        search.TextBox2.Text = "ไม่มี"
+        Assert.That(search.DataGridView1.RowCount, Iz.EqualTo(0))
         search.TextBox2.Text = "002"
         Assert.That(Column(search.DataGridView1, 0), Iz.EqualTo({"SE002"}))
+        ClickHeader(search.DataGridView1)
+        Assert.That(search.IsDisposed, Iz.False)
         ClickCell(search.DataGridView1, 0)
         Assert.That({sale.txtOrderNo.Text, sale.TextBox1.Text, sale.TextBox2.Text, sale.lblTotal.Text},
                     Iz.EqualTo({"SE002", "วิภา แสงทอง", "สมหญิง รักงาน", "700.00"}))
@@ -30,8 +34,12 @@ Public Class HistoryTests
         Assert.That(Column(history.qtypdt, 0).Count, Iz.EqualTo(4))
         history.TextBox2.Text = "หมวก"
         Assert.That(Column(history.qtypdt, 0), Iz.EqualTo({"PD003"}))
+        history.TextBox2.Text = "ไม่มี"
+        Assert.That(history.qtypdt.RowCount, Iz.EqualTo(0))
         history.TextBox2.Text = "PD001"
         Assert.That(Column(history.qtypdt, 2), Iz.EqualTo({"P003", "P001"}))
+        ClickHeader(history.qtypdt)
+        Assert.That(history.IsDisposed, Iz.False)
         ClickCell(history.qtypdt, 0)
         Assert.That({order.txtOrderNo.Text, order.TextBox1.Text, order.cbostatus.Text}, Iz.EqualTo({"PD001", "วิภา แสงทอง", "กำลังผลิต"}))
         Assert.That(history.IsDisposed, Iz.True)
@@ -52,8 +60,12 @@ Public Class HistoryTests
         receiving.Button1.PerformClick()
         Dim history = MyProject.Forms.ประวัติการรับเข้าที่ผลิต
         Assert.That(Column(history.qtypdt, 0), Iz.EqualTo({"PD002", "PD001"}))
+        history.TextBox2.Text = "ไม่มี"
+        Assert.That(history.qtypdt.RowCount, Iz.EqualTo(0))
         history.TextBox2.Text = "PD002"
         Assert.That(Column(history.qtypdt, 0), Iz.EqualTo({"PD002"}))
+        ClickHeader(history.qtypdt)
+        Assert.That(history.IsDisposed, Iz.False)
         history.TextBox2.Text = "กระเป๋า"
         Assert.That(Column(history.qtypdt, 0), Iz.EqualTo({"PD001"}))
         ClickCell(history.qtypdt, 0)

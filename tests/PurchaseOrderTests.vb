@@ -27,10 +27,21 @@ Public Class PurchaseOrderTests
     End Sub
 
     <Test>
-    Public Sub TheFirstOrderNumberIsOD001()
+    Public Sub OrderNumbersStartAtOD001AndCountOnPastOD999()
         Rows("DELETE FROM ODT")
         screen.btnNew.PerformClick()
         Assert.That(screen.txtOrderNo.Text, Iz.EqualTo("OD001"))
+        Rows("INSERT INTO ODT (Orders_No) VALUES ('OD999'), ('OD1000')")
+        screen.btnNew.PerformClick()
+        Assert.That(screen.txtOrderNo.Text, Iz.EqualTo("OD1001"))
+    End Sub
+
+    <Test>
+    Public Sub AProductWithAnEmptyStockOpensMarkedLow()
+        Rows("UPDATE Product_H SET QTY = NULL WHERE ProductNo = 'P003'")
+        MyProject.Forms.จัดการข้อมูลการสั่งซื้อสินค้าเข้าร้าน = Nothing
+        MyProject.Forms.หน้าหลัก.Button1.PerformClick()
+        Assert.That(LowStock(MyProject.Forms.จัดการข้อมูลการสั่งซื้อสินค้าเข้าร้าน.dgvProduct), Iz.EqualTo({"P002", "P003"}))
     End Sub
 
     <Test>
@@ -55,6 +66,8 @@ Public Class PurchaseOrderTests
     Public Sub TheProductsToOrderNarrowByTextOrByAStockRow()
         screen.TextBox2.Text = "ยีนส์"
         Assert.That(Column(screen.dgvProduct_Order, 0), Iz.EqualTo({"P002"}))
+        screen.TextBox2.Text = "ไม่มีสินค้านี้"
+        Assert.That(screen.dgvProduct_Order.RowCount, Iz.EqualTo(0))
         ClickCell(screen.dgvProduct, 3)
         Assert.That(screen.TextBox2.Text, Iz.EqualTo("P004"))
         Assert.That(Column(screen.dgvProduct_Order, 0), Iz.EqualTo({"P004"}))
@@ -127,8 +140,12 @@ Public Class PurchaseOrderTests
         screen.Button2.PerformClick()
         Dim history = MyProject.Forms.ค้นหาการสั่งซื้อสินค้าเข้าร้าน
         Assert.That(Column(history.DataGridView1, 0), Iz.EqualTo({"OD001", "OD002"}))
+        history.TextBox2.Text = "ไม่มี"
+        Assert.That(history.DataGridView1.RowCount, Iz.EqualTo(0))
         history.TextBox2.Text = "002"
         Assert.That(Column(history.DataGridView1, 0), Iz.EqualTo({"OD002"}))
+        ClickHeader(history.DataGridView1)
+        Assert.That(history.IsDisposed, Iz.False)
         ClickCell(history.DataGridView1, 0)
         Assert.That(screen.txtOrderNo.Text, Iz.EqualTo("OD002"))
         Assert.That(screen.dtpdate.Value.Date, Iz.EqualTo(New Date(2026, 12, 1)))
