@@ -225,7 +225,7 @@ Public Class จัดการข้อมูลการสั่งซื้�
         End Try
 
     End Sub
-    Private Sub txtOrders_ID_TextChanged(sender As Object, e As EventArgs) Handles txtOrderNo.TextChanged
+    Private Sub txtOrderNo_TextChanged(sender As Object, e As EventArgs) Handles txtOrderNo.TextChanged
 
 
     End Sub

@@ -41,7 +41,7 @@ Public Class ประวัติการผลิต
             qtypdt.Columns(6).HeaderText = "รวมราคา"
         End If
     End Sub
-    Private Sub dgvProduct_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles qtypdt.CellContentClick
+    Private Sub qtypdt_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles qtypdt.CellContentClick
         Dim Row As Integer
         Dim lsproducts As ListViewItem
         With qtypdt

@@ -87,7 +87,7 @@ Public Class ประวัติการรับเข้าที่ผล�
                 รับเข้าสินค้าที่ผลิต.dtpdate.Value = CDate(.Rows(irow).Cells(6).Value.ToString)
                 รับเข้าสินค้าที่ผลิต.Label17.Text = .Rows(irow).Cells(7).Value.ToString
                 รับเข้าสินค้าที่ผลิต.note.Text = .Rows(irow).Cells(8).Value.ToString
-                รับเข้าสินค้าที่ผลิต.numQTY.Value = CDec("0")
+                รับเข้าสินค้าที่ผลิต.numQTY.Value = 0
                 รับเข้าสินค้าที่ผลิต.Label18.Text = ""
                 ' Closes after one pick. The receiving form keeps the copied values.
                 Me.Close()
